@@ -518,7 +518,7 @@ Public Class frmSendingMails
     End Sub
 
     Private Sub dgvSendinMails_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSendinMails.CellDoubleClick
-        If e.RowIndex >= 0 And e.ColumnIndex = dgvSendinMails.Columns.Item("status").Index Then
+        If e.RowIndex >= 0 And e.ColumnIndex = dgvSendinMails.Columns.Item("Status").Index Then
             If dgvSendinMails.Rows(e.RowIndex).Cells("Status").ToolTipText.ToString <> "" Then
                 MsgBox(dgvSendinMails.Rows(e.RowIndex).Cells("Status").ToolTipText.ToString, MsgBoxStyle.Information)
             End If
