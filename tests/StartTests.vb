@@ -22,7 +22,8 @@ Public Class StartTests
     Public Sub RolledBackWorkIsUndoneAndCommittedWorkStays()
         ResetData()
         Dim iSrNo As Integer = AddMail(GoodSender, "a@example.org", "Before")
-        Dim objRequest As New DBRequest With {.Command = "update Mail_Master_Dtl set Sub = 'After' where SrNo = " & iSrNo, .Transactional = True}
+        Dim objRequest As New DBRequest With {.Command = "update Mail_Master_Dtl set Sub = 'After' where SrNo = @SrNo", .Transactional = True}
+        objRequest.Parameters.Add(New DBRequest.Parameter With {.ParamName = "@SrNo", .ParamValue = iSrNo})
         OpenDatabase()
         Try
             Dim dbf As New DBOraFactory
