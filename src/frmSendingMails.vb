@@ -141,9 +141,9 @@ Public Class frmSendingMails
                                ByVal pcSubject As String, ByVal pcBody As String, _
                                ByVal pcAttPath As String, ByRef sMesg As String) As Boolean
 
-        Dim cn As System.Net.Mail.SmtpClient
+        Dim cn As System.Net.Mail.SmtpClient = Nothing
         Dim i As Integer
-        Dim Message As System.Net.Mail.MailMessage
+        Dim Message As System.Net.Mail.MailMessage = Nothing
         Dim from As System.Net.Mail.MailAddress
         Dim objNCred As System.Net.NetworkCredential
         Dim strAttch As String()
@@ -198,6 +198,7 @@ Public Class frmSendingMails
             cn.UseDefaultCredentials = False
             cn.Credentials = objNCred
             cn.Send(Message)
+            cn.Dispose()
             cn = Nothing
             sMesg = "Mail Sent"
             Bsendmail = True
@@ -207,6 +208,14 @@ Public Class frmSendingMails
         Catch ex As System.Exception
             sMesg = "Unable To Sent Mail: <" & ex.Message & ">"
             Return False
+        Finally
+            ' Releases the attachment files and the connection, sent or not. Mono's MailMessage.Dispose
+            ' leaves the attachments open, so they are disposed first.
+            If Not Message Is Nothing Then
+                Message.Attachments.Dispose()
+                Message.Dispose()
+            End If
+            If Not cn Is Nothing Then cn.Dispose()
         End Try
 
     End Function
@@ -325,6 +334,7 @@ Public Class frmSendingMails
     Private Sub btnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSend.Click
 
         Dim pbStatus As Boolean = False
+        Dim pbComposed As Boolean = False
         lvRevenueDate = GetRevDate()
         bAppRunning = True
         If OptAuto.Checked Then
@@ -338,7 +348,8 @@ Public Class frmSendingMails
             End If
             dtTimeInterval = DateTime.Now.AddSeconds(iIntervalSec)
             ' Waits iIntervalSec (5 s) while pumping messages so STOP or closing the form can
-            ' cancel. It then runs ComposeMail once and leaves the loop.
+            ' cancel, in which case nothing is sent and no message is shown. Otherwise it runs
+            ' ComposeMail once and leaves the loop.
             Do While bAppRunning
                 If DateTime.Compare(DateTime.Now, dtTimeInterval) < 0 Then
                     Application.DoEvents()
@@ -346,9 +357,11 @@ Public Class frmSendingMails
                     Continue Do
                 End If
                 pbStatus = ComposeMail()
+                pbComposed = True
                 dtTimeInterval = DateTime.Now.AddSeconds(iIntervalSec)
                 bAppRunning = False
             Loop
+            If Not pbComposed Then Exit Sub
             ' ComposeMail returns True when at least one mail failed.
             If pbStatus Then
                 MsgBox("Few Mails Sent Successfully with some Failue Mails", MsgBoxStyle.Information, GV_PRODUCTNAME)
@@ -377,6 +390,7 @@ Public Class frmSendingMails
         Dim blnSendMail As Boolean
         Dim bSSL_enabled As Boolean
         Dim iTimeout As Integer
+        Dim blnDbFailed As Boolean = False
         If OptAuto.Checked Then Timer1.Enabled = False   '//Timer disabled to avoid message send again & again when execution time is more
         For i = 0 To dgvSendinMails.Rows.Count - 1
             ' Only manual mode honours the tick box. In automatic mode the Select1 column is
@@ -459,17 +473,19 @@ Public Class frmSendingMails
                 dbf.RollBackExecution()
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "CAREWORKS LIS")
                 Timer1.Enabled = False   '//Timer disabled to avoid message send again & again when execution time is more
+                blnDbFailed = True
             End Try
         Next
         ' In automatic mode every failed mail is queued again at once with Attemp reset to 0, so a
-        ' mail that keeps failing shows 1 attempt at most.
+        ' mail that keeps failing shows 1 attempt at most. After a database error the timer stays
+        ' off until STOP and START.
         If OptAuto.Checked Then
             FilldgvFailuorMails()
             For i = 0 To dgvFaliuoreMails.Rows.Count - 1
                 dgvFaliuoreMails.Rows(i).Cells(0).Value = True
             Next
             Resend()
-            Timer1.Enabled = True
+            If Not blnDbFailed Then Timer1.Enabled = True
         End If
         Return blnMailFailed
     End Function

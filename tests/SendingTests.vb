@@ -78,6 +78,25 @@ Public Class SendingTests
     End Sub
 
     <Fact>
+    Public Sub AutomaticSendStopsWhenTheOutcomeCannotBeWritten()
+        ResetData()
+        Dim iMail As Integer = AddMail(GoodSender, "a@example.org", "Unrecorded")
+        Sql("create trigger RefuseUpdate before update on Mail_Master_Dtl for each row signal sqlstate '45000' set message_text = 'Update refused'")
+        Dim frm As frmSendingMails = OpenForm()
+        Try
+            Find(Of Button)(frm, "btnSend").PerformClick()
+            Assert.True(WaitFor(Function() Messages.Count > 0, 15))
+            Pump(11000)
+            Assert.Equal({"Update refused"}, Messages)
+            Assert.Single(Directory.GetFiles(MailDir))
+            Assert.Equal("1", MailRow(iMail)("Status_Code"))
+        Finally
+            Sql("drop trigger RefuseUpdate")
+            CloseForm(frm)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DoubleClickOnTheStatusShowsWhyTheMailFailed()
         ResetData()
         Dim iFailing As Integer = AddMail(NoSender, "b@example.org", "Failing")
@@ -103,6 +122,30 @@ Public Class SendingTests
             Find(Of Button)(frm, "btnSend").PerformClick()
             Assert.Equal({"No Mail Found To Send Mail"}, Messages)
         Finally
+            CloseForm(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StopDuringTheManualWaitSendsNothingAndSaysNothing()
+        ResetData()
+        Dim iMail As Integer = AddMail(GoodSender, "a@example.org", "Stopped")
+        Dim frm As frmSendingMails = OpenForm()
+        Dim tmrStop As New Timer With {.Interval = 1000}
+        Try
+            Find(Of RadioButton)(frm, "OptMan").PerformClick()
+            Find(Of CheckBox)(frm, "chkSelectAll").Checked = True
+            AddHandler tmrStop.Tick, Sub()
+                                         tmrStop.Stop()
+                                         Find(Of Button)(frm, "btnStop").PerformClick()
+                                     End Sub
+            tmrStop.Start()
+            Find(Of Button)(frm, "btnSend").PerformClick()
+            Assert.Empty(Messages)
+            Assert.Equal("1", MailRow(iMail)("Status_Code"))
+            Assert.Empty(Directory.GetFiles(MailDir))
+        Finally
+            tmrStop.Dispose()
             CloseForm(frm)
         End Try
     End Sub
