@@ -64,7 +64,6 @@ Public Class frmSendingMails
         Dim dbf As New DBOraFactory
 
         Dim prmParameter As DBRequest.Parameter
-        dset_Mst_Dtl = New DataSet
         objRequest.Command = "SpSelMailMstDtl"
         objRequest.CommandType = CommandType.StoredProcedure
         objRequest.Role = DBRequest.UserRole.Administrator
@@ -114,7 +113,6 @@ Public Class frmSendingMails
         Dim j As Integer
         dgvFaliuoreMails.Rows.Clear()
         strQuery = "select 1 as 'Select All', SrNo, To_Add, CC_Add,BCC_Add , Sub ,Body , Att_Path, Status, Attemp, From_Add, From_Pass, Mail_Server, SMTP_Port, SSL_Enable,b.ver_no,b.mailidsrno from Mail_Master_Hdr a, Mail_Master_Dtl b where a.mailidsrno = b.mailidsrno  and b.Status_Code = '3'"
-        dset_Mst_Dtl = New DataSet
         dset_Mst_Dtl = F2Help.GetDataset(strQuery)
         ' The select list and the grid both have 17 columns in the same order. A column added to
         ' one must be added to the other at the same position.
@@ -419,7 +417,7 @@ Public Class frmSendingMails
             ' Quotes are removed because ErrStr is pasted into a quoted SQL literal in the failure
             ' update below.
             ErrStr = ErrStr.Replace("'", "")
-            dgvSendinMails.Rows(i).Cells("Status").ToolTipText = ErrStr.ToString
+            dgvSendinMails.Rows(i).Cells("Status").ToolTipText = ErrStr
 
 
             Try
@@ -535,8 +533,8 @@ Public Class frmSendingMails
 
     Private Sub dgvSendinMails_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSendinMails.CellDoubleClick
         If e.RowIndex >= 0 And e.ColumnIndex = dgvSendinMails.Columns.Item("Status").Index Then
-            If dgvSendinMails.Rows(e.RowIndex).Cells("Status").ToolTipText.ToString <> "" Then
-                MsgBox(dgvSendinMails.Rows(e.RowIndex).Cells("Status").ToolTipText.ToString, MsgBoxStyle.Information)
+            If dgvSendinMails.Rows(e.RowIndex).Cells("Status").ToolTipText <> "" Then
+                MsgBox(dgvSendinMails.Rows(e.RowIndex).Cells("Status").ToolTipText, MsgBoxStyle.Information)
             End If
         End If
     End Sub
